@@ -171,33 +171,33 @@ Partial Public Class Form1
     ''' Stores the special-announcement choice in the num4 setting; the five handlers below follow
     ''' the same combo-to-setting pairing that Timer2_Tick uses for the numpad keys.
     ''' </summary>
-    Private Sub ComboBox5_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub ComboBox5_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ComboBox5.SelectedIndexChanged
         My.Settings.num4 = ComboBox5.SelectedIndex
 
     End Sub
 
-    Private Sub ComboBox4_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub ComboBox4_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         My.Settings.num5 = ComboBox4.SelectedIndex
 
     End Sub
 
-    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         My.Settings.num6 = ComboBox3.SelectedIndex
 
     End Sub
 
-    Private Sub ComboBox8_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub ComboBox8_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ComboBox8.SelectedIndexChanged
 
         My.Settings.num7 = ComboBox8.SelectedIndex
 
     End Sub
 
-    Private Sub ComboBox7_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub ComboBox7_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged
         My.Settings.num8 = ComboBox7.SelectedIndex
 
     End Sub
 
-    Private Sub ComboBox6_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub ComboBox6_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
         My.Settings.num9 = ComboBox6.SelectedIndex
 
     End Sub

@@ -441,6 +441,130 @@ Partial Public Class Form1
         Return i
     End Function
 
+    ''' <summary>
+    ''' Speelt het fragment "_" & code uit My.Resources af en wacht tot het klaar is, zodat de
+    ''' fragmenten van een omroep na elkaar klinken.
+    ''' </summary>
+    Private Sub afspelen(ByVal code As String)
+        Using speler As New System.Media.SoundPlayer(CType(My.Resources.ResourceManager.GetObject("_" & code, My.Resources.Culture), IO.Stream))
+            speler.PlaySync()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Kondigt het volgende station aan (reeks 8400) zonder de selectie te verplaatsen; is dat het
+    ''' laatste station, dan volgt het eindfragment zoals in omroep.
+    ''' </summary>
+    Private Sub aankondiging()
+        Dim volgende As Integer = ComboBox1.SelectedIndex + 1
+        afspelen("8400" & wave(ComboBox1.Items.Item(volgende)) & "") 'volgend station
+        If volgende = ComboBox1.Items.Count - 1 Then
+            afspelen("1000058") 'eindigt hier
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Zelfde reeksregel als TextBox1_TextChanged en TextBox2_TextChanged: minstens drie cijfers
+    ''' en de sleutel (cijfers zonder de laatste twee) & "00" staat in kolom 0 van treinseries.
+    ''' </summary>
+    Private Function isgeldig(ByVal nummer As String) As Boolean
+        If nummer Is Nothing OrElse nummer.Length < 3 Then
+            Return False
+        End If
+        Dim sleutel As String = nummer.Substring(0, nummer.Length - 2) & "00"
+        For x As Integer = 0 To 98
+            If treinseries(x, 0) = sleutel Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Na het overschakelen op het nieuwe treinnummer: meldt dat de trein verder rijdt als de
+    ''' nieuwe treinsoort (Label10) naar het laatste station van de nieuwe route.
+    ''' </summary>
+    Private Sub rijdverderals()
+        Select Case Label10.Text
+            Case ("Stoptrein")
+                afspelen("1000007") 'Stoptrein
+            Case ("Sneltrein")
+                afspelen("1000027") 'Snel
+            Case ("Sprinter")
+                afspelen("1000025") 'Sneltrein
+            Case ("Intercity")
+                afspelen("1000026") 'intercity
+            Case ("Fyra")
+                afspelen("1000095") 'Fyra high speed
+            Case ("Thalys")
+                afspelen("1000096") 'Thalys international
+            Case ("ICE")
+                afspelen("1000097") 'ICE
+        End Select
+        afspelen("1000009")
+        afspelen("8420" & wave(ComboBox1.Items.Item(ComboBox1.Items.Count - 1)) & "")
+    End Sub
+
+    ''' <summary>
+    ''' Speelt het omroepbericht met dit nummer uit omroepberichten; 0 is "(Geen)" en speelt niets.
+    ''' </summary>
+    Private Sub speciaalomr(ByVal index As Integer)
+        Select Case index
+            Case 1
+                afspelen("1000006") 'Deze Sprinter rijdt niet verder
+            Case 2
+                afspelen("1000019") 'Extra controle
+            Case 3
+                afspelen("1000036") 'Waarschuwing gladde perrons
+            Case 4
+                afspelen("1000037") 'Aankondiging combineren
+            Case 5
+                afspelen("1000038") 'Testbericht servicemonteur
+            Case 6
+                afspelen("1000041") 'Verboden te roken
+            Case 7
+                afspelen("1000051") 'Uitstappen
+            Case 8
+                afspelen("1000052") 'Zakkenrollers
+            Case 9
+                afspelen("1000053") 'Zakkenrollers (Engels)
+            Case 10
+                afspelen("1000060") 'Welkom Sprinter
+            Case 11
+                afspelen("1000072") 'Dodenherdenking
+            Case 12
+                afspelen("1000075") 'Nieuwe dienstregeling
+                afspelen("1000" & (101 + ComboBox9.SelectedIndex)) 'maand
+            Case 13
+                afspelen("1000094") 'Afval
+            Case 14
+                afspelen("1000211") 'Denk aan uw eigendommen
+            Case 15
+                afspelen("1000221") 'Vergeet uw eigendommen niet
+            Case 16
+                afspelen("2000001") 'Harwich London Liverpool Street
+            Case 17
+                afspelen("2000002") 'Werkzaamheden tussen
+                afspelen("8410" & wave(ComboBox13.SelectedItem) & "")
+                afspelen("2000003") 'en
+                afspelen("8420" & wave(ComboBox14.SelectedItem) & "")
+            Case 18
+                afspelen("2000004") 'Rijdt niet verder dan
+                afspelen("8420" & wave(ComboBox12.SelectedItem) & "")
+            Case 19
+                afspelen("2000005") 'OV-Chipkaart
+            Case 20
+                afspelen("2000006") 'Stopt vandaag ook in
+                afspelen("8420" & wave(ComboBox15.SelectedItem) & "")
+            Case 21
+                afspelen("2000013") 'Jingle
+        End Select
+    End Sub
+
+    Private Function IsProcessRunning(ByVal naam As String) As Boolean
+        Return System.Diagnostics.Process.GetProcessesByName(naam).Length > 0
+    End Function
+
     Private Sub TextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' Every character outside codes 48 to 57, the digits, is refused, and then backspace (8)
         ' is let through again.
