@@ -38,4 +38,78 @@ Public Class RouteTests
         Roep("TextBox1_KeyPress", F.TextBox1, letter)
         Assert.That(letter.Handled, [Is].True)
     End Sub
+
+    <Test>
+    Public Sub J5_RouteBewerken()
+        F.CheckedListBox1.SelectedIndex = 0
+        F.ComboBox10.SelectedItem = "Appingedam"
+        Klik("Button1_Click")
+        Assert.That(F.ComboBox1.Items(1), [Is].EqualTo("Appingedam"))
+        Klik("Button9_Click")
+        Assert.That(F.CheckedListBox1.Items(2), [Is].EqualTo("Appingedam"))
+        Assert.That(F.CheckedListBox1.GetItemChecked(2), [Is].True)
+        Klik("Button8_Click")
+        Klik("Button7_Click")
+        Assert.That(Items(F.ComboBox1), [Is].EqualTo(Route512))
+        F.CheckedListBox1.SetItemChecked(1, False)
+        Roep("CheckedListBox1_MouseUp", Nothing, Nothing)
+        Assert.That(Items(F.ComboBox1), [Is].EqualTo(Route512.Where(Function(s) s <> "Assen").ToArray()))
+        Klik("Button3_Click")
+        Assert.That(F.ComboBox1.Items.Count, [Is].EqualTo(0))
+        Klik("Button2_Click")
+        Assert.That(Items(F.ComboBox1), [Is].EqualTo(Route512))
+    End Sub
+
+    ''' <summary>Drukt op de standaardknop van de eerstvolgende dialoogvensters die Form1 opent, en onthoudt ze.</summary>
+    Private Function Beantwoord(Optional aantal As Integer = 1) As List(Of Form)
+        Dim gezien As New List(Of Form)
+        Dim klok As New Timer With {.Interval = 500}
+        AddHandler klok.Tick, Sub()
+                                  For Each venster As Form In Application.OpenForms
+                                      If venster IsNot F AndAlso venster.Visible AndAlso Not gezien.Contains(venster) Then
+                                          gezien.Add(venster)
+                                          If venster.AcceptButton IsNot Nothing Then venster.AcceptButton.PerformClick() Else venster.Close()
+                                          If gezien.Count = aantal Then klok.Stop()
+                                          Exit For
+                                      End If
+                                  Next
+                              End Sub
+        klok.Start()
+        Return gezien
+    End Function
+
+    <Test>
+    Public Sub J6_RouteOpslaanEnOpenen()
+        Dim bestand = IO.Path.Combine(IO.Path.GetTempPath(), "ris-" & Guid.NewGuid().ToString("N") & ".ris")
+        F.SaveFileDialog1.FileName = bestand
+        Beantwoord()
+        Klik("Button11_Click")
+        Assert.That(IO.File.ReadAllLines(bestand), [Is].EqualTo({"3", "263", "073", "747", "055", "621", "258", "282"}))
+        F.TextBox1.Text = ""
+        F.OpenFileDialog1.FileName = bestand
+        Beantwoord()
+        Klik("Button10_Click")
+        Assert.That(Items(F.ComboBox1), [Is].EqualTo(Route512))
+        Assert.That(F.ComboBox11.SelectedItem, [Is].EqualTo("Intercity"))
+    End Sub
+
+    <Test>
+    Public Sub J6_GeenRoutebestandWordtGeweigerd()
+        Dim bestand = IO.Path.Combine(IO.Path.GetTempPath(), "ris-" & Guid.NewGuid().ToString("N") & ".ris")
+        IO.File.WriteAllLines(bestand, {"3", "263", "Assen"})
+        F.OpenFileDialog1.FileName = bestand
+        Dim vensters = Beantwoord(2)
+        Klik("Button10_Click")
+        Application.DoEvents()
+        Assert.That(vensters.Select(Function(v) v.Text), Has.Member("Fout!"))
+        Assert.That(Items(F.ComboBox1), [Is].EqualTo(Route512))
+    End Sub
+
+    <Test>
+    Public Sub J13_MeerEnMinderOpties()
+        Klik("uitbreiden_Click")
+        Assert.That(F.Width, [Is].EqualTo(683))
+        Klik("uitbreiden_Click")
+        Assert.That(F.Width, [Is].EqualTo(400))
+    End Sub
 End Class
