@@ -442,8 +442,8 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Speelt het fragment "_" & code uit My.Resources af en wacht tot het klaar is, zodat de
-    ''' fragmenten van een omroep na elkaar klinken.
+    ''' Plays the fragment "_" & code from My.Resources and waits until it has finished, so the
+    ''' fragments of one announcement follow one another.
     ''' </summary>
     Private Sub afspelen(ByVal code As String)
         Using speler As New System.Media.SoundPlayer(CType(My.Resources.ResourceManager.GetObject("_" & code, My.Resources.Culture), IO.Stream))
@@ -452,8 +452,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Kondigt het volgende station aan (reeks 8400) zonder de selectie te verplaatsen; is dat het
-    ''' laatste station, dan volgt het eindfragment zoals in omroep.
+    ''' Announces the coming stop (the 8400 series) without moving the selection; when that stop is
+    ''' the last one, the terminus fragment follows as in omroep.
     ''' </summary>
     Private Sub aankondiging()
         Dim volgende As Integer = ComboBox1.SelectedIndex + 1
@@ -464,8 +464,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Zelfde reeksregel als TextBox1_TextChanged en TextBox2_TextChanged: minstens drie cijfers
-    ''' en de sleutel (cijfers zonder de laatste twee) & "00" staat in kolom 0 van treinseries.
+    ''' The series rule of TextBox1_TextChanged and TextBox2_TextChanged: at least three digits, and
+    ''' the key (the digits without the last two) & "00" is found in column 0 of treinseries.
     ''' </summary>
     Private Function isgeldig(ByVal nummer As String) As Boolean
         If nummer Is Nothing OrElse nummer.Length < 3 Then
@@ -481,8 +481,8 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Na het overschakelen op het nieuwe treinnummer: meldt dat de trein verder rijdt als de
-    ''' nieuwe treinsoort (Label10) naar het laatste station van de nieuwe route.
+    ''' After the switch to the new train number: announces that the train continues as the new
+    ''' train type (Label10) to the last stop of the new route.
     ''' </summary>
     Private Sub rijdverderals()
         Select Case Label10.Text
@@ -506,7 +506,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Speelt het omroepbericht met dit nummer uit omroepberichten; 0 is "(Geen)" en speelt niets.
+    ''' Plays the message with this index in omroepberichten; 0 is "(Geen)" and plays nothing.
     ''' </summary>
     Private Sub speciaalomr(ByVal index As Integer)
         Select Case index
