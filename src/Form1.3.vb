@@ -506,7 +506,6 @@ Partial Public Class Form1
     Private Sub TextBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox2.TextChanged
 
         CheckedListBox2.Items.Clear()
-        ComboBox2.Items.Clear()
         ' Up to two characters only disable GroupBox9; longer numbers are matched by series, e.g.
         ' 3547 looks for the row whose column 0 is 3500.
         If TextBox2.Text.Length > 2 Then

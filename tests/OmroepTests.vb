@@ -52,4 +52,18 @@ Public Class OmroepTests
         Assert.That(Opname, [Is].EqualTo({"8400282", "1000058"}))
         Assert.That(F.ComboBox1.SelectedIndex, [Is].EqualTo(5))
     End Sub
+
+    <Test>
+    Public Sub J10_BegroetingVanHetUur()
+        F.TextBox2.Text = "513" 'een vervolgnummer laat de begroetingen staan
+        F.CheckBox1.Checked = True
+        F.RadioButton2.Checked = True
+        F.NumericUpDown3.Value = 12
+        F.NumericUpDown4.Value = 59
+        F.NumericUpDown5.Value = 59
+        Roep("Timer4_Tick", Nothing, EventArgs.Empty) 'de klok loopt naar 13:00:00, middag
+        Assert.That(F.NumericUpDown3.Value, [Is].EqualTo(13))
+        Klik("Button5_Click")
+        Assert.That(Opname.Take(2), [Is].EqualTo({"1000200", "1000083"}))
+    End Sub
 End Class
