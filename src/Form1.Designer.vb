@@ -6,13 +6,13 @@ Partial Class Form1
     Public omroepberichten As String()
     Public maanden As String()
     ''' <summary>
-    ''' Stopmarkeringen ("1" of "0") per halte voor de terugreis; Button4_Click vult ze.
+    ''' Stop marks ("1" or "0") per stop for the return trip; Button4_Click fills them.
     ''' </summary>
     Dim geselect(377) As String
 
     Public Sub New()
         InitializeComponent()
-        ' Gegevens.treinseries vult rijen 1 tot 98 en kolommen tot 30 worden gelezen; Gegevens.stations vult 377 rijen van 5 kolommen.
+        ' Gegevens fills treinseries rows up to 98 (columns up to 30 are read) and stations rows up to 377 of 5 columns.
         ReDim treinseries(98, 30)
         ReDim stations(377, 4)
     End Sub

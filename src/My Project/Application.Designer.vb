@@ -1,8 +1,8 @@
 Namespace My
 
     ''' <summary>
-    ''' Start van het programma (MyType WindowsForms): Form1 is het hoofdvenster en de instellingen
-    ''' worden bij het afsluiten bewaard.
+    ''' Program start (MyType WindowsForms): Form1 is the main form, and the settings are saved on
+    ''' shutdown.
     ''' </summary>
     Partial Friend Class MyApplication
 

@@ -1,8 +1,8 @@
 Namespace My
 
     ''' <summary>
-    ''' De gebruikersinstellingen uit Settings.settings: de keuze per numpad-toets (num4-num9) en de
-    ''' toetscodes voor omroep, herhaling en aankondiging (omr, her, aan).
+    ''' The user settings of Settings.settings: the message chosen per numpad key (num4-num9) and the
+    ''' key codes for announce, repeat and pre-announce (omr, her, aan).
     ''' </summary>
     <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
     Partial Friend NotInheritable Class MySettings
