@@ -34,10 +34,10 @@ Public Class SneltoetsTests
         Assert.That(Global.RIS.My.Settings.omr, [Is].EqualTo(97))
     End Sub
 
-    ''' <summary>Houdt de toetsen een seconde in op het X-scherm (xdotool laat ze los zodra het stopt) en laat Timer2 tikken.</summary>
+    ''' <summary>Houdt de toetsen twee seconden in op het X-scherm (xdotool laat ze los zodra het stopt) en laat Timer2 tikken.</summary>
     Private Sub TikMet(ParamArray toetsen As String())
-        Dim houd = Process.Start("xdotool", "keydown " & String.Join(" ", toetsen) & " sleep 1 keyup " & String.Join(" ", toetsen))
-        Threading.Thread.Sleep(400)
+        Dim houd = Process.Start("xdotool", "keydown " & String.Join(" ", toetsen) & " sleep 2 keyup " & String.Join(" ", toetsen))
+        Threading.Thread.Sleep(800)
         Roep("Timer2_Tick", Nothing, EventArgs.Empty)
         houd.WaitForExit()
     End Sub
@@ -47,7 +47,10 @@ Public Class SneltoetsTests
         'niet als eigen kindproces gestart (Mono geeft dat de volledige padnaam), zoals de simulator naast RIS draait
         Dim schil = Process.Start("sh", "-c ""'" & AppDomain.CurrentDomain.BaseDirectory & "../../../stubs/train-simulator.sh'; true""")
         Try
-            Threading.Thread.Sleep(500)
+            For i = 1 To 50
+                If Roep("IsProcessRunning", "Train Simulator") Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
             TikMet("KP_1") 'de omroep-toets NumLock 1 (97)
             Assert.That(F.ComboBox1.SelectedItem, [Is].EqualTo("Assen"))
             Assert.That(Opname, [Is].EqualTo({"1000002", "8420073"}))
