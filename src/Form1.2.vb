@@ -359,13 +359,13 @@ Partial Public Class Form1
         ComboBox9.SelectedIndex = 0 'Januari wordt geselecteerd
         ' Each of the four extra station boxes starts on a random station from the list filled
         ' above.
-        x = r.Next(0, ComboBox12.Items.Count - 1)
+        x = r.Next(0, ComboBox12.Items.Count)
         ComboBox12.SelectedIndex = x
-        x = r.Next(0, ComboBox13.Items.Count - 1)
+        x = r.Next(0, ComboBox13.Items.Count)
         ComboBox13.SelectedIndex = x
-        x = r.Next(0, ComboBox14.Items.Count - 1)
+        x = r.Next(0, ComboBox14.Items.Count)
         ComboBox14.SelectedIndex = x
-        x = r.Next(0, ComboBox15.Items.Count - 1)
+        x = r.Next(0, ComboBox15.Items.Count)
         ComboBox15.SelectedIndex = x
         ' Timer1_Tick keeps recomputing which controls are enabled, so most buttons enable and
         ' disable without their own event handlers.
@@ -385,10 +385,11 @@ Partial Public Class Form1
             RichTextBox1.LoadFile(args(1), RichTextBoxStreamType.PlainText)
             Dim counter As Integer = 0
             Dim foutief As Integer = 0
+            If RichTextBox1.Lines.Length = 0 Then foutief = 1
             For i = 0 To RichTextBox1.Lines.Length - 1
                 If counter = 0 Then
                     If IsNumeric(RichTextBox1.Lines(i)) Then
-                        If Not RichTextBox1.Lines(i) < 8 Then
+                        If Not RichTextBox1.Lines(i) < 7 Then
                             foutief = 1
                         End If
                     Else

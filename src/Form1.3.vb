@@ -374,14 +374,16 @@ Partial Public Class Form1
 
             Dim regel = 0
             Dim fout = 0
-            ' Validation: the first line must be numeric and below 8, every later line numeric and
-            ' below 999, so a blank line or a value like 1045 rejects the whole file.
+            ' Validation: the file must not be empty, the first line must be numeric and below 7
+            ' (ComboBox11's seven types), every later line numeric and below 999, so a blank line
+            ' or a value like 1045 rejects the whole file.
+            If RichTextBox1.Lines.Length = 0 Then fout = 1
             For i = 0 To RichTextBox1.Lines.Length - 1
                 If regel = 0 Then
 
 
                     If IsNumeric(RichTextBox1.Lines(i)) Then
-                        If Not RichTextBox1.Lines(i) < 8 Then
+                        If Not RichTextBox1.Lines(i) < 7 Then
                             fout = 1
                         End If
                     Else

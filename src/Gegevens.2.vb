@@ -881,7 +881,7 @@ Partial Module Gegevens
         Form1.treinseries(61, 2) = "Lw"
         Form1.treinseries(61, 3) = "Gw"
         Form1.treinseries(61, 4) = "Akm"
-        Form1.treinseries(61, 5) = "Hv"
+        Form1.treinseries(61, 5) = "Hr"
         Form1.treinseries(61, 6) = "Wv"
         Form1.treinseries(61, 7) = "Swk"
         Form1.treinseries(61, 8) = "Mp"
@@ -979,7 +979,7 @@ Partial Module Gegevens
         Form1.treinseries(68, 8) = "Bkf"
         Form1.treinseries(68, 9) = "Ekz"
 
-        Form1.treinseries(69, 0) = "Asd"
+        Form1.treinseries(69, 0) = "14600"
         Form1.treinseries(69, 1) = "Sprinter"
         Form1.treinseries(69, 2) = "Asd"
         Form1.treinseries(69, 3) = "Ass"
@@ -1228,13 +1228,13 @@ Partial Module Gegevens
 
         Form1.treinseries(94, 0) = "14700"
         Form1.treinseries(94, 1) = "Sprinter"
-        Form1.treinseries(94, 16) = "Utg"
-        Form1.treinseries(94, 17) = "Kma"
-        Form1.treinseries(94, 18) = "Wm"
-        Form1.treinseries(94, 19) = "Kzd"
-        Form1.treinseries(94, 20) = "Kbw"
-        Form1.treinseries(94, 21) = "Zd"
-        Form1.treinseries(94, 22) = "Asd"
+        Form1.treinseries(94, 2) = "Utg"
+        Form1.treinseries(94, 3) = "Kma"
+        Form1.treinseries(94, 4) = "Wm"
+        Form1.treinseries(94, 5) = "Kzd"
+        Form1.treinseries(94, 6) = "Kbw"
+        Form1.treinseries(94, 7) = "Zd"
+        Form1.treinseries(94, 8) = "Asd"
 
         ' Row 37's stops with Hlms inserted after Hlm, so the row ends at column 7.
         Form1.treinseries(95, 0) = "15400"

@@ -22,6 +22,13 @@ Public Class RouteTests
         Assert.That(F.Label10.Text, [Is].EqualTo("Intercity"))
         Assert.That(F.Label4.Text, [Is].EqualTo("Groningen - Den Haag Centraal"))
         Assert.That(F.ComboBox1.SelectedIndex, [Is].EqualTo(0))
+        F.TextBox1.Text = "14700"
+        Assert.That(F.Label4.Text, [Is].EqualTo("Uitgeest - Amsterdam Centraal"))
+        Assert.That(F.ComboBox1.Items.Count, [Is].EqualTo(7))
+        F.TextBox1.Text = "14600"
+        Assert.That(F.Label4.Text, [Is].EqualTo("Amsterdam Centraal - Uitgeest"))
+        F.TextBox1.Text = "10700"
+        Assert.That(F.ComboBox1.Items(3), [Is].EqualTo("Heerenveen"))
     End Sub
 
     <Test>
