@@ -41,8 +41,8 @@ Partial Public Class Form1
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     ''' <summary>
-    ''' Holds column 1 of the matched treinseries row. omroep picks the type fragment by comparing
-    ''' this text, so a type missing from its Case labels plays no type fragment.
+    ''' Holds column 1 of the matched treinseries row. treinsoort picks the type fragment by
+    ''' comparing this text, so a type missing from its Case labels plays no type fragment.
     ''' </summary>
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents ComboBox11 As System.Windows.Forms.ComboBox
@@ -142,22 +142,7 @@ Partial Public Class Form1
             If overst(ComboBox1.Text) = "overstap" And ComboBox1.SelectedIndex <> ComboBox1.Items.Count - 1 Then
                 afspelen("1000008") 'Om hier over te stappen op de
                 'Type outputproblemen!....
-                Select Case Label10.Text
-                    Case ("Stoptrein")
-                        afspelen("1000007") 'Stoptrein
-                    Case ("Sneltrein")
-                        afspelen("1000027") 'Snel
-                    Case ("Sprinter")
-                        afspelen("1000025") 'Sneltrein
-                    Case ("Intercity")
-                        afspelen("1000026") 'intercity
-                    Case ("Fyra")
-                        afspelen("1000095") 'Fyra high speed
-                    Case ("Thalys")
-                        afspelen("1000096") 'Thalys international
-                    Case ("ICE")
-                        afspelen("1000097") 'ICE
-                End Select
+                treinsoort()
 
                 afspelen("1000013") 'is gereserveerd
                 'maxwijzigingen van stations vinden
@@ -301,22 +286,7 @@ Partial Public Class Form1
                 ' Nothing is announced when no unchecked station lies in that range.
                 If maxwijzigingen > 0 Then
                     afspelen("1000008")
-                    Select Case Label10.Text
-                        Case ("Stoptrein")
-                            afspelen("1000007") 'Stoptrein
-                        Case ("Sneltrein")
-                            afspelen("1000027") 'Snel
-                        Case ("Sprinter")
-                            afspelen("1000025") 'Sneltrein
-                        Case ("Intercity")
-                            afspelen("1000026") 'intercity
-                        Case ("Fyra")
-                            afspelen("1000095") 'Fyra high speed
-                        Case ("Thalys")
-                            afspelen("1000096") 'Thalys international
-                        Case ("ICE")
-                            afspelen("1000097") 'ICE
-                    End Select
+                    treinsoort()
                     afspelen("1000009")
 
                     For x As Integer = 0 To 30
@@ -481,10 +451,9 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' After the switch to the new train number: announces that the train continues as the new
-    ''' train type (Label10) to the last stop of the new route.
+    ''' Plays the fragment for the train type in Label10, as omroep and rijdverderals announce it.
     ''' </summary>
-    Private Sub rijdverderals()
+    Private Sub treinsoort()
         Select Case Label10.Text
             Case ("Stoptrein")
                 afspelen("1000007") 'Stoptrein
@@ -501,6 +470,14 @@ Partial Public Class Form1
             Case ("ICE")
                 afspelen("1000097") 'ICE
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' After the switch to the new train number: announces that the train continues as the new
+    ''' train type (Label10) to the last stop of the new route.
+    ''' </summary>
+    Private Sub rijdverderals()
+        treinsoort()
         afspelen("1000009")
         afspelen("8420" & wave(ComboBox1.Items.Item(ComboBox1.Items.Count - 1)) & "")
     End Sub
