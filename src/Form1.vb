@@ -103,7 +103,7 @@ Partial Public Class Form1
             ' wave returns its argument unchanged when no column 1 value matches, so an unknown
             ' station still builds a code. This Try guards only this one fragment.
             Try
-                afspelen("8420" & wave(ComboBox1.Text) & "") '#komt binnen spoor
+                afspelen("8420" & wave(ComboBox1.Text)) '#komt binnen spoor
             Catch ex As Exception
 
             End Try
@@ -111,7 +111,7 @@ Partial Public Class Form1
                 'Vertrekt op weg naar
                 afspelen("1000024") 'vertrekt op weg naar
                 Try
-                    afspelen("8420" & wave(ComboBox1.Text) & "") '@verkrijgbaar bij
+                    afspelen("8420" & wave(ComboBox1.Text)) '@verkrijgbaar bij
                 Catch ex As Exception
 
                 End Try
@@ -207,13 +207,13 @@ Partial Public Class Form1
                             afspelen("1000020") 'en vandaar verder
                         End If
                         Try
-                            afspelen("8420" & wave(st(x)) & "") '@1000014 richting
+                            afspelen("8420" & wave(st(x))) '@1000014 richting
                         Catch ex As Exception
                         End Try
                         Exit For
                     Else
                         Try
-                            afspelen("8410" & wave(st(x)) & "") '@1000014 richting
+                            afspelen("8410" & wave(st(x))) '@1000014 richting
                         Catch ex As Exception
                         End Try
                     End If
@@ -244,8 +244,8 @@ Partial Public Class Form1
             If overst(ComboBox1.Items.Item(ComboBox1.SelectedIndex)) = "overstap" Or geenstop = True Then
                 'maxwijzigingen van stations vinden
                 Dim checkbegin As Integer
+                Dim huidig As Integer
                 Dim checkeind As Integer
-                Dim checgeeneind As Integer
                 ' This st is not filled with empty strings. An unset entry is Nothing, which
                 ' equals "" in Visual Basic string comparison, so the speaking loop below still
                 ' stops at the first unused slot.
@@ -259,23 +259,23 @@ Partial Public Class Form1
                 Next
                 For v As Integer = 0 To CheckedListBox1.Items.Count - 1
                     If CheckedListBox1.Items.Item(v).ToString = ComboBox1.SelectedItem Then
-                        checkeind = v
+                        huidig = v
                         Exit For
                     End If
                 Next
                 ' Scanning starts at the later of the first checked item and the selected station,
                 ' so unchecked stations behind the train are not named.
-                If checkbegin < checkeind Then checkbegin = checkeind
+                If checkbegin < huidig Then checkbegin = huidig
                 ' The last checked index bounds the scan. Example: A to E with only C unchecked
                 ' and B selected gives a start of 1 and an end of 4, so st = C.
                 For v As Integer = CheckedListBox1.Items.Count - 1 To 0 Step -1
                     If CheckedListBox1.GetItemCheckState(v) = CheckState.Checked Then
-                        checgeeneind = v
+                        checkeind = v
                         Exit For
                     End If
                 Next
 
-                For v As Integer = checkbegin To checgeeneind
+                For v As Integer = checkbegin To checkeind
                     If CheckedListBox1.GetItemCheckState(v) = CheckState.Unchecked Then
                         st(maxwijzigingen) = CheckedListBox1.Items.Item(v).ToString
                         maxwijzigingen = maxwijzigingen + 1
@@ -295,14 +295,14 @@ Partial Public Class Form1
                                 afspelen("1000020") 'en vandaar verder
                             End If
                             Try
-                                afspelen("8420" & wave(st(x)) & "") '@1000014 richting
+                                afspelen("8420" & wave(st(x))) '@1000014 richting
                             Catch ex As Exception
 
                             End Try
                             Exit For
                         Else
                             Try
-                                afspelen("8410" & wave(st(x)) & "") '@1000014 richting
+                                afspelen("8410" & wave(st(x))) '@1000014 richting
                             Catch ex As Exception
 
                             End Try
@@ -317,21 +317,21 @@ Partial Public Class Form1
                 afspelen("1000062") 'Deze trein eindigd hier waarschijnlijk als extra trein.
             End If
 
-            Dim w As Boolean = False
+            Dim waarschuwen As Boolean = False
             ' The warning applies only with RadioButton1: RadioButton10 plays it at every station,
             ' RadioButton9 at transfer stations and the terminus, and RadioButton11 at the
             ' terminus only.
             If RadioButton1.Checked = True Then
                 If RadioButton10.Checked = True Then
-                    w = True
+                    waarschuwen = True
                 End If
                 If RadioButton9.Checked = True And (overst(ComboBox1.SelectedItem) = "overstap" Or ComboBox1.SelectedIndex = ComboBox1.Items.Count - 1) Then
-                    w = True
+                    waarschuwen = True
                 End If
                 If RadioButton11.Checked = True And ComboBox1.SelectedIndex = ComboBox1.Items.Count - 1 Then
-                    w = True
+                    waarschuwen = True
                 End If
-                If w = True Then
+                If waarschuwen = True Then
                     afspelen("3000001") 'dit is een waarschuwing!
                 End If
             End If
@@ -344,43 +344,43 @@ Partial Public Class Form1
     ''' Maps a column 0 value to column 1 by a linear scan in which the first match wins. An unknown
     ''' value comes back unchanged, so the route still lists it.
     ''' </summary>
-    Private Function verkorting(ByVal i As String)
+    Private Function verkorting(ByVal afkorting As String)
         For j As Integer = 0 To 377
-            If stations(j, 0) = i Then
+            If stations(j, 0) = afkorting Then
                 Return stations(j, 1)
             End If
         Next
-        Return i
+        Return afkorting
     End Function
     ''' <summary>
     ''' Reverse of verkorting, from column 1 to column 0, returning the input when nothing matches.
     ''' </summary>
-    Private Function verkortinginv(ByVal i As String)
+    Private Function verkortinginv(ByVal naam As String)
         For j As Integer = 0 To 377
-            If stations(j, 1) = i Then
+            If stations(j, 1) = naam Then
                 Return stations(j, 0)
             End If
         Next
-        Return i
+        Return naam
     End Function
     ''' <summary>
     ''' Maps a column 1 value to column 2, the part omroep joins after the 8410 or 8420 prefix.
     ''' </summary>
-    Private Function wave(ByVal i As String)
+    Private Function wave(ByVal naam As String)
         For j As Integer = 0 To 377
-            If stations(j, 1) = i Then
+            If stations(j, 1) = naam Then
                 Return stations(j, 2)
             End If
         Next
-        Return i
+        Return naam
     End Function
     ''' <summary>
     ''' Unlike the other lookups, this returns Nothing rather than the input when no column 2 value
     ''' matches.
     ''' </summary>
-    Private Function waveinv(ByVal i As String)
+    Private Function waveinv(ByVal code As String)
         For j As Integer = 0 To 377
-            If stations(j, 2) = i Then
+            If stations(j, 2) = code Then
                 Return stations(j, 1)
             End If
         Next
@@ -390,25 +390,25 @@ Partial Public Class Form1
     ''' Returns column 3, which callers compare with "overstap". When no row matches it returns the
     ''' station name itself.
     ''' </summary>
-    Private Function overst(ByVal i As String)
+    Private Function overst(ByVal naam As String)
         For j As Integer = 0 To 377
-            If stations(j, 1) = i Then
+            If stations(j, 1) = naam Then
                 Return stations(j, 3)
             End If
         Next
-        Return i
+        Return naam
     End Function
     ''' <summary>
     ''' Returns column 4, which omroep matches against operator codes; when no row matches it
     ''' returns the input.
     ''' </summary>
-    Private Function speciaal(ByVal i As String)
+    Private Function speciaal(ByVal naam As String)
         For j As Integer = 0 To 377
-            If stations(j, 1) = i Then
+            If stations(j, 1) = naam Then
                 Return stations(j, 4)
             End If
         Next
-        Return i
+        Return naam
     End Function
 
     ''' <summary>
@@ -427,7 +427,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub aankondiging()
         Dim volgende As Integer = ComboBox1.SelectedIndex + 1
-        afspelen("8400" & wave(ComboBox1.Items.Item(volgende)) & "") 'volgend station
+        afspelen("8400" & wave(ComboBox1.Items.Item(volgende))) 'volgend station
         If volgende = ComboBox1.Items.Count - 1 Then
             afspelen("1000058") 'eindigt hier
         End If
@@ -455,19 +455,19 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub treinsoort()
         Select Case Label10.Text
-            Case ("Stoptrein")
+            Case "Stoptrein"
                 afspelen("1000007") 'Stoptrein
-            Case ("Sneltrein")
+            Case "Sneltrein"
                 afspelen("1000027") 'Snel
-            Case ("Sprinter")
+            Case "Sprinter"
                 afspelen("1000025") 'Sneltrein
-            Case ("Intercity")
+            Case "Intercity"
                 afspelen("1000026") 'intercity
-            Case ("Fyra")
+            Case "Fyra"
                 afspelen("1000095") 'Fyra high speed
-            Case ("Thalys")
+            Case "Thalys"
                 afspelen("1000096") 'Thalys international
-            Case ("ICE")
+            Case "ICE"
                 afspelen("1000097") 'ICE
         End Select
     End Sub
@@ -479,7 +479,7 @@ Partial Public Class Form1
     Private Sub rijdverderals()
         treinsoort()
         afspelen("1000009")
-        afspelen("8420" & wave(ComboBox1.Items.Item(ComboBox1.Items.Count - 1)) & "")
+        afspelen("8420" & wave(ComboBox1.Items.Item(ComboBox1.Items.Count - 1)))
     End Sub
 
     ''' <summary>
@@ -522,17 +522,17 @@ Partial Public Class Form1
                 afspelen("2000001") 'Harwich London Liverpool Street
             Case 17
                 afspelen("2000002") 'Werkzaamheden tussen
-                afspelen("8410" & wave(ComboBox13.SelectedItem) & "")
+                afspelen("8410" & wave(ComboBox13.SelectedItem))
                 afspelen("2000003") 'en
-                afspelen("8420" & wave(ComboBox14.SelectedItem) & "")
+                afspelen("8420" & wave(ComboBox14.SelectedItem))
             Case 18
                 afspelen("2000004") 'Rijdt niet verder dan
-                afspelen("8420" & wave(ComboBox12.SelectedItem) & "")
+                afspelen("8420" & wave(ComboBox12.SelectedItem))
             Case 19
                 afspelen("2000005") 'OV-Chipkaart
             Case 20
                 afspelen("2000006") 'Stopt vandaag ook in
-                afspelen("8420" & wave(ComboBox15.SelectedItem) & "")
+                afspelen("8420" & wave(ComboBox15.SelectedItem))
             Case 21
                 afspelen("2000013") 'Jingle
         End Select
@@ -561,16 +561,14 @@ Partial Public Class Form1
         CheckedListBox1.Items.Clear()
         ComboBox1.Items.Clear()
         Dim j As Integer
-        Dim ar As String
         If TextBox1.Text.Length > 2 Then
             j = 0
             ' Forms the series key by replacing the last two digits with 00: 3512 becomes 3500,
             ' which is matched against column 0 of rows 0 to 98.
-            Dim i As String = TextBox1.Text.Substring(0, TextBox1.Text.Length - 2) & "00"
-            Label6.Text = i
+            Dim sleutel As String = TextBox1.Text.Substring(0, TextBox1.Text.Length - 2) & "00"
+            Label6.Text = sleutel
             For x As Integer = 0 To 98
-                ar = treinseries(x, 0)
-                If ar = i Then
+                If treinseries(x, 0) = sleutel Then
                     ' Even numbers read stations from column 2 forward and odd numbers from column
                     ' 30 backward, so one row serves both directions: 3512 runs forward and 3513
                     ' in reverse.
@@ -586,8 +584,8 @@ Partial Public Class Form1
                                 ComboBox1.SelectedIndex = 0
                                 Return
                             Else
-                                CheckedListBox1.Items.Add(verkorting(treinseries(x, w).ToString))
-                                ComboBox1.Items.Add(verkorting(treinseries(x, w).ToString))
+                                CheckedListBox1.Items.Add(verkorting(treinseries(x, w)))
+                                ComboBox1.Items.Add(verkorting(treinseries(x, w)))
 
                                 'toevoegen toevoeging
                                 For h As Integer = 0 To CheckedListBox1.Items.Count - 1
@@ -611,8 +609,8 @@ Partial Public Class Form1
                                     j = 1
                                 End If
 
-                                CheckedListBox1.Items.Add(verkorting(treinseries(x, w).ToString))
-                                ComboBox1.Items.Add(verkorting(treinseries(x, w).ToString))
+                                CheckedListBox1.Items.Add(verkorting(treinseries(x, w)))
+                                ComboBox1.Items.Add(verkorting(treinseries(x, w)))
 
                                 'toevoegen toevoeging
                                 For h As Integer = 0 To CheckedListBox1.Items.Count - 1
