@@ -1,8 +1,5 @@
 Option Explicit On
 Imports System
-Imports System.Threading
-Imports System.Media
-Imports System.IO.Ports
 Imports System.Windows.Forms
 
 Partial Public Class Form1
@@ -288,9 +285,8 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Starts in the narrow layout; uitbreiden_Click toggles between 400 and 683 pixels and
         ' decides the current mode by comparing against 400.
-        Width = "400"
-        PictureBox1.Width = "400"
-        Dim x As Integer
+        Width = 400
+        PictureBox1.Width = 400
         Dim i As Integer
         Dim r As New Random
         Gegevens.treinseries()
@@ -359,14 +355,10 @@ Partial Public Class Form1
         ComboBox9.SelectedIndex = 0 'Januari wordt geselecteerd
         ' Each of the four extra station boxes starts on a random station from the list filled
         ' above.
-        x = r.Next(0, ComboBox12.Items.Count)
-        ComboBox12.SelectedIndex = x
-        x = r.Next(0, ComboBox13.Items.Count)
-        ComboBox13.SelectedIndex = x
-        x = r.Next(0, ComboBox14.Items.Count)
-        ComboBox14.SelectedIndex = x
-        x = r.Next(0, ComboBox15.Items.Count)
-        ComboBox15.SelectedIndex = x
+        ComboBox12.SelectedIndex = r.Next(0, ComboBox12.Items.Count)
+        ComboBox13.SelectedIndex = r.Next(0, ComboBox13.Items.Count)
+        ComboBox14.SelectedIndex = r.Next(0, ComboBox14.Items.Count)
+        ComboBox15.SelectedIndex = r.Next(0, ComboBox15.Items.Count)
         ' Timer1_Tick keeps recomputing which controls are enabled, so most buttons enable and
         ' disable without their own event handlers.
         Timer1.Start()
@@ -498,16 +490,16 @@ Partial Public Class Form1
     ''' Moves to the next checked stop and announces it. The guard requires a selected stop that is
     ''' not the last. When the train will continue under a valid new number (RadioButton4 with
     ''' CheckBox2 and isgeldig on TextBox2), omroep(1) is used and the stop's name is kept in
-    ''' tijdelijk; otherwise omroep(0) is used.
+    ''' huidigehalte; otherwise omroep(0) is used.
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If ComboBox1.SelectedIndex >= 0 And Not ComboBox1.SelectedIndex = ComboBox1.Items.Count - 1 Then
             ComboBox1.SelectedIndex = ComboBox1.SelectedIndex + 1
-            Dim tijdelijk As String
+            Dim huidigehalte As String
             Dim i As Integer
             If RadioButton4.Checked And CheckBox2.Checked And isgeldig(TextBox2.Text) = True Then
                 omroep(1)
-                tijdelijk = ComboBox1.SelectedItem
+                huidigehalte = ComboBox1.SelectedItem
             Else
                 omroep(0)
             End If
@@ -537,19 +529,19 @@ Partial Public Class Form1
                 ' last two, or Substring or CDbl throws. Example: "3598" with step 3 gives 98 + 3
                 ' = 101, then 101 - 100 = 1, which is below 10, so a zero is padded and the result
                 ' is "3501".
-                If (CDbl(treinnr.Substring(treinnr.Length - 2)) + CDbl(NumericUpDown2.Value) > 99) Then
-                    If (CDbl(treinnr.Substring(treinnr.Length - 2)) + CDbl(NumericUpDown2.Value) - 100 < 10) Then
-                        TextBox1.Text = treinnr.Substring(0, treinnr.Length - 2) + "0" + CStr(CDbl(treinnr.Substring(treinnr.Length - 2)) + CDbl(NumericUpDown2.Value) - 100)
+                If (CDbl(treinnr.Substring(treinnr.Length - 2)) + NumericUpDown2.Value > 99) Then
+                    If (CDbl(treinnr.Substring(treinnr.Length - 2)) + NumericUpDown2.Value - 100 < 10) Then
+                        TextBox1.Text = treinnr.Substring(0, treinnr.Length - 2) + "0" + CStr(CDbl(treinnr.Substring(treinnr.Length - 2)) + NumericUpDown2.Value - 100)
                     Else
                         ' Example: "3595" with step 20 gives 115 - 100 = 15, so the result is
                         ' "3515" with no padding.
-                        TextBox1.Text = treinnr.Substring(0, treinnr.Length - 2) + CStr(CDbl(treinnr.Substring(treinnr.Length - 2)) + CDbl(NumericUpDown2.Value) - 100)
+                        TextBox1.Text = treinnr.Substring(0, treinnr.Length - 2) + CStr(CDbl(treinnr.Substring(treinnr.Length - 2)) + NumericUpDown2.Value - 100)
                     End If
 
                 Else
                     ' No wrap is needed, so the whole number is added to. Example: "3548" with
                     ' step 1 becomes "3549".
-                    TextBox1.Text = CStr(CDbl(TextBox1.Text) + CDbl(NumericUpDown2.Value))
+                    TextBox1.Text = CStr(CDbl(TextBox1.Text) + NumericUpDown2.Value)
                 End If
 
                 ComboBox1.Items.Clear()
@@ -623,10 +615,10 @@ Partial Public Class Form1
                 ' the next arrival at a last stop does not trigger this block again.
                 TextBox2.Text = Nothing
                 CheckedListBox2.Items.Clear()
-                ' Reselects the stop whose name was kept in tijdelijk if it is still in the new
+                ' Reselects the stop whose name was kept in huidigehalte if it is still in the new
                 ' list; otherwise the selection stays on the first stop.
                 For i = 0 To ComboBox1.Items.Count - 1
-                    If tijdelijk = ComboBox1.Items(i) Then
+                    If huidigehalte = ComboBox1.Items(i) Then
                         ComboBox1.SelectedIndex = i
                         Exit For
                     End If
@@ -783,13 +775,13 @@ Partial Public Class Form1
     ''' and switches back to the narrow layout.
     ''' </summary>
     Private Sub uitbreiden_Click(sender As Object, e As EventArgs) Handles uitbreiden.Click
-        If Me.Width = "400" Then
-            Width = "683"
-            PictureBox1.Width = "683"
+        If Me.Width = 400 Then
+            Width = 683
+            PictureBox1.Width = 683
             uitbreiden.Text = "Minder opties"
         Else
-            Width = "400"
-            PictureBox1.Width = "400"
+            Width = 400
+            PictureBox1.Width = 400
             uitbreiden.Text = "Meer opties"
         End If
     End Sub

@@ -40,9 +40,9 @@ Partial Public Class Form1
 
     Private Sub Timer2_Tick(sender As Object, e As System.EventArgs) Handles Timer2.Tick
 
-        ' Nothing fires while key code 17 is held or when neither simulator process name is
+        ' Nothing fires while Ctrl is held or when neither simulator process name is
         ' running; a key held across several ticks fires again on each tick.
-        If GetKeyPress(17) = 0 And (IsProcessRunning("Train Simulator") Or IsProcessRunning("Trein Simulator")) Then
+        If GetKeyPress(Keys.ControlKey) = 0 And (IsProcessRunning("Train Simulator") Or IsProcessRunning("Trein Simulator")) Then
 
 
             ' The three hotkey codes are read from label text on every tick, so the labels must
@@ -52,12 +52,12 @@ Partial Public Class Form1
             Dim aankondigingknop As Boolean = GetKeyPress(CInt(Label28.Text))
 
             '*** SPECIAAL ***
-            Dim num4 As Boolean = GetKeyPress(100)
-            Dim num5 As Boolean = GetKeyPress(101)
-            Dim num6 As Boolean = GetKeyPress(102)
-            Dim num7 As Boolean = GetKeyPress(103)
-            Dim num8 As Boolean = GetKeyPress(104)
-            Dim num9 As Boolean = GetKeyPress(105)
+            Dim num4 As Boolean = GetKeyPress(Keys.NumPad4)
+            Dim num5 As Boolean = GetKeyPress(Keys.NumPad5)
+            Dim num6 As Boolean = GetKeyPress(Keys.NumPad6)
+            Dim num7 As Boolean = GetKeyPress(Keys.NumPad7)
+            Dim num8 As Boolean = GetKeyPress(Keys.NumPad8)
+            Dim num9 As Boolean = GetKeyPress(Keys.NumPad9)
 
             ' The ElseIf chain gives one action per tick, in this priority: omroep, herhaling,
             ' aankondiging, then numpad 4 to 9.
@@ -407,7 +407,7 @@ Partial Public Class Form1
 
                 ' Only reached when every line passed, so the first line converts to a ComboBox11
                 ' index.
-                ComboBox11.SelectedIndex() = RichTextBox1.Lines(0)
+                ComboBox11.SelectedIndex = RichTextBox1.Lines(0)
 
                 CheckedListBox1.Items.Clear()
                 For i = 1 To RichTextBox1.Lines.Length - 1
@@ -511,15 +511,12 @@ Partial Public Class Form1
         ' Up to two characters only disable GroupBox9; longer numbers are matched by series, e.g.
         ' 3547 looks for the row whose column 0 is 3500.
         If TextBox2.Text.Length > 2 Then
-            Dim index As Integer = 0
-            Dim probe As String
-            Dim nietgevonden As String = TextBox2.Text.Substring(0, TextBox2.Text.Length - 2) & "00"
+            Dim sleutel As String = TextBox2.Text.Substring(0, TextBox2.Text.Length - 2) & "00"
 
             ' Only rows 0 to 98 are searched, and each non-matching row sets geldig to False, so
             ' it stays False when no row matches.
             For i = 0 To 98
-                probe = treinseries(i, 0)
-                If probe = nietgevonden Then
+                If treinseries(i, 0) = sleutel Then
                     ' Even numbers list columns 2 upward and leave the whole handler at the first
                     ' empty cell; odd numbers list from column 30 down, skipping empty cells, so
                     ' the route is shown reversed.
@@ -529,7 +526,7 @@ Partial Public Class Form1
                             If treinseries(i, v) = Nothing Then
                                 Exit Sub
                             Else
-                                CheckedListBox2.Items.Add(verkorting(treinseries(i, v).ToString))
+                                CheckedListBox2.Items.Add(verkorting(treinseries(i, v)))
                                 For j = 0 To CheckedListBox2.Items.Count - 1
                                     CheckedListBox2.SetItemChecked(j, True)
                                 Next
@@ -539,10 +536,7 @@ Partial Public Class Form1
                     Else
                         For x = 30 To 2 Step -1
                             If Not treinseries(i, x) = Nothing Then
-                                If index = 0 Then
-                                    index = 1
-                                End If
-                                CheckedListBox2.Items.Add(verkorting(treinseries(i, x).ToString))
+                                CheckedListBox2.Items.Add(verkorting(treinseries(i, x)))
                                 For j = 0 To CheckedListBox2.Items.Count - 1
                                     CheckedListBox2.SetItemChecked(j, True)
                                 Next
