@@ -6,7 +6,7 @@ Public Class OmroepTests
     Private Shared ReadOnly Zwolle As String() = {"1000002", "8420747", "1000008", "1000026", "1000013", "8410055", "8410621", "8410258", "1000020", "8420282"}
 
     <Test>
-    Public Sub J3_OmroepVolgendeHalteEnHerhalen()
+    Public Sub OmroepVolgendeHalteEnHerhalen()
         F.ComboBox1.SelectedIndex = 1 'Assen
         Klik("Button4_Click")
         Assert.That(F.ComboBox1.SelectedItem, [Is].EqualTo("Zwolle"))
@@ -18,7 +18,7 @@ Public Class OmroepTests
     End Sub
 
     <Test>
-    Public Sub J3_EindpuntEnWaarschuwing()
+    Public Sub EindpuntEnWaarschuwing()
         F.ComboBox1.SelectedIndex = 5 'Gouda
         F.RadioButton11.Checked = True 'waarschuwing alleen aan het eindpunt
         Klik("Button4_Click")
@@ -29,7 +29,7 @@ Public Class OmroepTests
     End Sub
 
     <Test>
-    Public Sub J3_OvergeslagenHaltesWordenGenoemd()
+    Public Sub OvergeslagenHaltesWordenGenoemd()
         F.CheckedListBox1.SetItemChecked(3, False) 'Amersfoort
         Roep("CheckedListBox1_MouseUp", Nothing, Nothing)
         F.ComboBox1.SelectedIndex = 1 'Assen
@@ -42,7 +42,7 @@ Public Class OmroepTests
     End Sub
 
     <Test>
-    Public Sub J4_AankondigingVolgendeHalte()
+    Public Sub AankondigingVolgendeHalte()
         Klik("Button6_Click")
         Assert.That(Opname, [Is].EqualTo({"8400073"}))
         Assert.That(F.ComboBox1.SelectedIndex, [Is].EqualTo(0))
@@ -54,7 +54,7 @@ Public Class OmroepTests
     End Sub
 
     <Test>
-    Public Sub J10_BegroetingVanHetUur()
+    Public Sub BegroetingVanHetUur()
         F.TextBox2.Text = "513" 'een vervolgnummer laat de begroetingen staan
         F.CheckBox1.Checked = True
         F.RadioButton2.Checked = True

@@ -5,7 +5,7 @@ Public Class RouteTests
     Private Shared ReadOnly Route512 As String() = {"Groningen", "Assen", "Zwolle", "Amersfoort", "Utrecht Centraal", "Gouda", "Den Haag Centraal"}
 
     <Test>
-    Public Sub J1_StartVultLijstenEnInstellingen()
+    Public Sub StartVultLijstenEnInstellingen()
         Assert.That(F.Width, [Is].EqualTo(400))
         Assert.That(F.ComboBox10.Items.Count, [Is].GreaterThan(300))
         Assert.That(F.ComboBox9.Items(0), [Is].EqualTo("Januari"))
@@ -16,7 +16,7 @@ Public Class RouteTests
     End Sub
 
     <Test>
-    Public Sub J2_TreinnummerGeeftRoute()
+    Public Sub TreinnummerGeeftRoute()
         Assert.That(Items(F.ComboBox1), [Is].EqualTo(Route512))
         Assert.That(Items(F.CheckedListBox1), [Is].EqualTo(Route512))
         Assert.That(F.Label10.Text, [Is].EqualTo("Intercity"))
@@ -32,7 +32,7 @@ Public Class RouteTests
     End Sub
 
     <Test>
-    Public Sub J2_OnevenNummerRijdtTerugOnbekendNummerVraagtOpnieuw()
+    Public Sub OnevenNummerRijdtTerugOnbekendNummerVraagtOpnieuw()
         F.TextBox1.Text = "513"
         Assert.That(Items(F.ComboBox1), [Is].EqualTo(Route512.Reverse().ToArray()))
         Assert.That(F.Label4.Text, [Is].EqualTo("Den Haag Centraal - Groningen"))
@@ -47,7 +47,7 @@ Public Class RouteTests
     End Sub
 
     <Test>
-    Public Sub J5_RouteBewerken()
+    Public Sub RouteBewerken()
         F.CheckedListBox1.SelectedIndex = 0
         F.ComboBox10.SelectedItem = "Appingedam"
         Klik("Button1_Click")
@@ -86,7 +86,7 @@ Public Class RouteTests
     End Function
 
     <Test>
-    Public Sub J6_RouteOpslaanEnOpenen()
+    Public Sub RouteOpslaanEnOpenen()
         Dim bestand = IO.Path.Combine(IO.Path.GetTempPath(), "ris-" & Guid.NewGuid().ToString("N") & ".ris")
         F.SaveFileDialog1.FileName = bestand
         Beantwoord()
@@ -101,7 +101,7 @@ Public Class RouteTests
     End Sub
 
     <Test>
-    Public Sub J6_GeenRoutebestandWordtGeweigerd()
+    Public Sub GeenRoutebestandWordtGeweigerd()
         Dim bestand = IO.Path.Combine(IO.Path.GetTempPath(), "ris-" & Guid.NewGuid().ToString("N") & ".ris")
         IO.File.WriteAllLines(bestand, {"3", "263", "Assen"})
         F.OpenFileDialog1.FileName = bestand
@@ -113,7 +113,7 @@ Public Class RouteTests
     End Sub
 
     <Test>
-    Public Sub J13_MeerEnMinderOpties()
+    Public Sub MeerEnMinderOpties()
         Klik("uitbreiden_Click")
         Assert.That(F.Width, [Is].EqualTo(683))
         Klik("uitbreiden_Click")

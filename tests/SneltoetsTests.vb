@@ -7,7 +7,7 @@ Public Class SneltoetsTests
     End Sub
 
     <Test>
-    Public Sub J11_SneltoetsInstellen()
+    Public Sub SneltoetsInstellen()
         Klik("Button18_Click")
         Druk(Keys.Home)
         Assert.That(F.Label31.Text, [Is].EqualTo(CStr(CInt(Keys.Home))))
@@ -31,7 +31,7 @@ Public Class SneltoetsTests
 
         Klik("Button18_Click")
         Druk(Keys.NumPad1)
-        Assert.That(Global.RIS.My.Settings.omr, [Is].EqualTo(97))
+        Assert.That(Global.RIS.My.Settings.omr, [Is].EqualTo(CInt(Keys.NumPad1)))
     End Sub
 
     ''' <summary>Houdt de toetsen twee seconden in op het X-scherm (xdotool laat ze los zodra het stopt) en laat Timer2 tikken.</summary>
@@ -43,7 +43,7 @@ Public Class SneltoetsTests
     End Sub
 
     <Test>
-    Public Sub J12_SneltoetsInDeSimulator()
+    Public Sub SneltoetsInDeSimulator()
         'niet als eigen kindproces gestart (Mono geeft dat de volledige padnaam), zoals de simulator naast RIS draait
         Dim schil = Process.Start("sh", "-c ""'" & AppDomain.CurrentDomain.BaseDirectory & "../../../stubs/train-simulator.sh'; true""")
         Try

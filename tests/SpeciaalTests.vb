@@ -3,7 +3,7 @@ Public Class SpeciaalTests
     Inherits Hulp
 
     <Test>
-    Public Sub J9_KnoppenSpelenGekozenBericht()
+    Public Sub KnoppenSpelenGekozenBericht()
         Dim keuzes = {F.ComboBox5, F.ComboBox4, F.ComboBox3, F.ComboBox8, F.ComboBox7, F.ComboBox6}
         Dim knoppen = {"Button12_Click", "Button13_Click", "Button14_Click", "Button15_Click", "Button16_Click", "Button17_Click"}
         Dim berichten = {12, 17, 18, 20, 0, 21}

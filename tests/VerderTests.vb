@@ -5,7 +5,7 @@ Public Class VerderTests
     Private Shared ReadOnly Route513 As String() = {"Den Haag Centraal", "Gouda", "Utrecht Centraal", "Amersfoort", "Zwolle", "Assen", "Groningen"}
 
     <Test>
-    Public Sub J7_RijdtVerderAlsAnderNummer()
+    Public Sub RijdtVerderAlsAnderNummer()
         F.RadioButton4.Checked = True
         F.CheckBox2.Checked = True
         F.CheckBox3.Checked = True
@@ -24,7 +24,7 @@ Public Class VerderTests
     End Sub
 
     <Test>
-    Public Sub J7_OngeldigNummerRijdtNietVerder()
+    Public Sub OngeldigNummerRijdtNietVerder()
         F.RadioButton4.Checked = True
         F.CheckBox2.Checked = True
         For Each nummer In {"", "51", "99912"}
@@ -40,7 +40,7 @@ Public Class VerderTests
     End Sub
 
     <Test>
-    Public Sub J8_RetourMetOmgekeerdeHaltes()
+    Public Sub RetourMetOmgekeerdeHaltes()
         F.RadioButton3.Checked = True
         F.NumericUpDown2.Value = 1
         F.CheckBox4.Checked = True
@@ -57,7 +57,7 @@ Public Class VerderTests
     End Sub
 
     <Test>
-    Public Sub J8_RetourNummerBinnenHetHonderdtal()
+    Public Sub RetourNummerBinnenHetHonderdtal()
         F.RadioButton3.Checked = True
         F.NumericUpDown2.Value = 3
         F.TextBox1.Text = "598"
